@@ -93,6 +93,7 @@ Public Class Form1
         ' match an entry once the items exist, which is why settings are reloaded after the list
         ' is filled.
         My.Settings.Reload()    'reload user setting after update library list
+        comboLibrary.Text = My.Settings.TXT_COMBO_LIB    'select the saved kit again
     End Sub
     '--------------------------------------------------------------------
     ' Function: convert resistor-value from text-format (ex: "34k0", "10R5") to double
@@ -182,6 +183,7 @@ Public Class Form1
         If (Me.comboLibrary.Text.Length = 0) Then
             Exit Sub
         End If
+        My.Settings.TXT_COMBO_LIB = Me.comboLibrary.Text   'remember the chosen kit
         'get new library-path
         g_KitPath = g_KitDir & "\" & Me.comboLibrary.Text & ".TXT"
 
