@@ -533,15 +533,15 @@ Public Class Form1
     End Sub
     'Start resolve button
     Private Sub btGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGo.Click
-        ' Results from every checked mode go into this one list and are sorted together
-        ' afterwards, so it must be cleared first.
-        g_ValueList.Clear()
         ' The parsed value goes straight into g_DesiredValue, which every Calculate_ routine
         ' reads.
         If Me.TextToResistorValue(Me.tbDesiredValue.Text, g_DesiredValue) = False Then
             MsgBox("Input Invalid!")
             Exit Sub
         End If
+        ' Results from every checked mode go into this one list and are sorted together
+        ' afterwards, so it must be cleared first.
+        g_ValueList.Clear()
         lstResult.Items.Clear()
         lblState.Text = ""
         '-------------------------------

@@ -118,6 +118,9 @@ Public Class Form1Tests
 
             form.tbDesiredValue.Text = "4X7"
             Assert.Equal("Input Invalid!", MessageOf(Sub() form.btGo.PerformClick()))
+            form.lstResult.SelectedIndices.Clear()
+            form.lstResult.Items(1).Selected = True      'the rows of the last search still answer
+            Assert.Equal(form.lstResult.Items(1).SubItems(2).Text, form.lblDetail_Value.Text)
         Finally
             CloseForm(form)
         End Try
