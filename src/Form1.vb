@@ -444,10 +444,10 @@ Public Class Form1
 
                     If (res2.rValue <> 0) Then
 
-                        ' Only triples with i <= j <= k are tried, so R3 never comes earlier in
-                        ' the kit list than the parallel pair. n entries give n(n+1)(n+2)/6
-                        ' triples, e.g. 171700 for 100 entries.
-                        For k = j To resLen - 1
+                        ' Each parallel pair (i <= j) is tried with every entry as R3, since R3
+                        ' in series may come anywhere in the kit list. n entries give n*n(n+1)/2
+                        ' triples, e.g. 505000 for 100 entries.
+                        For k = 0 To resLen - 1
                             res3 = g_ResistorList.Item(k)
 
                             If (res3.rValue <> 0) Then

@@ -222,11 +222,12 @@ Public Class Form1Tests
         Try
             ChooseKit(form, "ZERO")
             SetModes(form, True, True, True, True)
-            For Each example In {("11K", "10K + 1K", "11000.00"), ("909R", "10K || 1K", "909.09"), ("1K9", "( 10K || 1K ) + 1K", "1909.09")}
+            For Each example In {("11K", "10K + 1K", "11000.00"), ("909R", "10K || 1K", "909.09"), ("1K9", "( 10K || 1K ) + 1K", "1909.09"),
+                                 ("10K5", "( 1K || 1K ) + 10K", "10500.00")}
                 Assert.Equal(example.Item2, Calculate(form, example.Item1)(0))
                 Assert.Equal(example.Item3, form.lblDetail_Value.Text)
             Next
-            Assert.Equal({"10K"}, Calculate(form, "10K"))           'not 10K + 0R
+            Assert.Equal({"10K"}, Calculate(form, "9K6"))           'not 10K + 0R
             Assert.Equal({"10K || 10K"}, Calculate(form, "5K"))     'not ( 10K || 10K ) + 0R
         Finally
             CloseForm(form)
