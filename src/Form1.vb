@@ -152,10 +152,11 @@ Public Class Form1
                 Case "R"
             End Select
 
-            ' Any text CDbl rejects, such as a second decimal point from two inner unit letters,
-            ' is caught here and returns False with rValue left as it was.
+            ' The text is read with the invariant culture, as its decimal point is always "." here.
+            ' Any text Double.Parse rejects, such as a second decimal point from two inner unit
+            ' letters, is caught here and returns False with rValue left as it was.
             Try
-                rValue = CDbl(subResTxt)
+                rValue = Double.Parse(subResTxt, System.Globalization.CultureInfo.InvariantCulture)
                 rValue = rValue * nKFactor
                 bConvertOK = True
             Catch ex As Exception

@@ -190,14 +190,20 @@ Public Class Form1Tests
     Public Sub ResistorTextForms()
         Using form As New Form1()
             Dim parse = GetType(Form1).GetMethod("TextToResistorValue", BindingFlags.NonPublic Or BindingFlags.Instance)
-            For Each example In {("47", 47.0), (" 47r", 47.0), ("4k7", 4700.0), ("34K0", 34000.0), ("10R5", 10.5), ("2M2", 2200000.0), ("100K", 100000.0)}
-                Dim args As Object() = {example.Item1, 0.0}
-                Assert.True(CBool(parse.Invoke(form, args)), example.Item1)
-                Assert.Equal(example.Item2, CDbl(args(1)), 6)
-            Next
-            Dim refused As Object() = {"4R7K5", 1.0}
-            Assert.False(CBool(parse.Invoke(form, refused)))
-            Assert.Equal(1.0, refused(1))
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")    'comma as decimal separator
+            Try
+                For Each example In {("47", 47.0), (" 47r", 47.0), ("4k7", 4700.0), ("34K0", 34000.0), ("10R5", 10.5), ("2M2", 2200000.0), ("100K", 100000.0)}
+                    Dim args As Object() = {example.Item1, 0.0}
+                    Assert.True(CBool(parse.Invoke(form, args)), example.Item1)
+                    Assert.Equal(example.Item2, CDbl(args(1)), 6)
+                Next
+                Dim refused As Object() = {"4R7K5", 1.0}
+                Assert.False(CBool(parse.Invoke(form, refused)))
+                Assert.Equal(1.0, refused(1))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
 
