@@ -109,7 +109,6 @@ Public Class Form1
         Dim unitChar As String
         Dim i As Integer
         Dim nMaxLen As Integer
-        Dim strTmp As String
 
         ' resTxt is ByRef, so the caller's variable or property is written back trimmed and
         ' upper-cased. The button handler passes tbDesiredValue.Text, and the kit loader stores
@@ -142,8 +141,7 @@ Public Class Form1
             Next
 
             nKFactor = 1
-            strTmp = unitChar
-            Select Case strTmp
+            Select Case unitChar
                 Case "M"
                     nKFactor = 1000 * 1000
                 Case "K"
@@ -171,7 +169,6 @@ Public Class Form1
     End Function
 
     Private Sub comboLibrary_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboLibrary.SelectedIndexChanged
-        Dim resTxt As String        'Resistor value in text
         Dim resVal As Double        'Resitor value after convert from text
         Dim resUnit As RES_UNIT
         Dim strLine As String       'contain data for single line from resistor list: each value separate by ","
@@ -324,7 +321,7 @@ Public Class Form1
                     res2 = g_ResistorList.Item(j)
 
                     If (res2.rValue <> 0) Then
-                        nRESValue = res1.rValue + (res2.rValue)    'cong'
+                        nRESValue = res1.rValue + res2.rValue    'cong'
                         nERRValue = nRESValue - g_DesiredValue    'Sai so
                         nRESError = nERRValue / g_DesiredValue * 100 'Phan tram sai so
                         'Check if calculate result can satisfy
